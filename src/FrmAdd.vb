@@ -2,7 +2,7 @@ Imports StockInfoHelper
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Dialog owned by frmStockSetup. It appends a stock checked online to the owner's lists.
+''' Dialog owned by frmStockSetup or frmSetup. It appends a stock checked online to the owner's lists.
 ''' </summary>
 Public Class frmAdd
 
@@ -60,38 +60,36 @@ Public Class frmAdd
             count = txtCount.Value
             longCode = CalvaZa.LongCode(theCode)
             Try
-                ' Any exception in this block, including one from the Owner cast below, is logged
-                ' and reported as a network failure.
+                ' Any exception in this block is logged and reported as a network failure.
                 Dim itemStock As New StockInfoHelper.Stock(longCode)
                 If Not itemStock Is Nothing And itemStock.GetName.Length > 0 Then
                     Dim name As String
                     name = itemStock.GetName
                     Dim i As Integer
-                    ' Owner must be a frmStockSetup, so the dialog has to be shown with that form
-                    ' as its owner.
-                    With CType(Me.Owner, frmStockSetup)
-                        For i = 0 To .lbStock.Items.Count - 1
-                            ' Duplicates are found by exact display text "name(longCode)", so the
-                            ' same code under a different name is not caught.
-                            If .lbStock.Items(i).Equals(name & "(" & longCode & ")") Then
-                                .lbStock.SelectedIndex = i
-                                MsgBox("该股票已经存在！")
-                                Exit Sub
-                            End If
-                        Next i
-                        ' lbStock, lbStockTmp and tmpStock stay index-aligned. j is the new item's
-                        ' position in all three.
-                        .lbStock.Items.Add(name & "(" & longCode & ")")
-                        ' Record format is code|cost|count. A cost of 12.5 and a count of 100 give
-                        ' "code|12.5|100".
-                        .lbStockTmp.Items.Add(longCode & "|" & costPrice & "|" & count)
-                        itemStock.SetCostPrice(costPrice)
-                        itemStock.SetCount(count)
-                        Dim j As Integer
-                        j = .lbStock.Items.Count - 1
-                        .tmpStock(j) = itemStock
-                        txtName.Text = name
-                    End With
+                    ' The owner is a frmStockSetup or a frmSetup: both hold lbStock and lbStockTmp.
+                    Dim lbStock As ListBox = Me.Owner.Controls.Find("lbStock", True)(0)
+                    Dim lbStockTmp As ListBox = Me.Owner.Controls.Find("lbStockTmp", True)(0)
+                    For i = 0 To lbStock.Items.Count - 1
+                        ' Duplicates are found by exact display text "name(longCode)", so the
+                        ' same code under a different name is not caught.
+                        If lbStock.Items(i).Equals(name & "(" & longCode & ")") Then
+                            lbStock.SelectedIndex = i
+                            MsgBox("该股票已经存在！")
+                            Exit Sub
+                        End If
+                    Next i
+                    ' lbStock, lbStockTmp and frmStockSetup's tmpStock stay index-aligned. j is the
+                    ' new item's position in all three.
+                    lbStock.Items.Add(name & "(" & longCode & ")")
+                    ' Record format is code|cost|count. A cost of 12.5 and a count of 100 give
+                    ' "code|12.5|100".
+                    lbStockTmp.Items.Add(longCode & "|" & costPrice & "|" & count)
+                    itemStock.SetCostPrice(costPrice)
+                    itemStock.SetCount(count)
+                    Dim j As Integer
+                    j = lbStock.Items.Count - 1
+                    If TypeOf Me.Owner Is frmStockSetup Then CType(Me.Owner, frmStockSetup).tmpStock(j) = itemStock
+                    txtName.Text = name
 
 
                 Else

@@ -347,23 +347,24 @@ Public Class cCalvaZa
     End Sub
 
     Public Sub Alert()
-        ' Each alert entry is an array whose element 1 is the stock code. Elements 2, 3 and 4 are
-        ' passed to checkAlert in reverse order.
-        Dim alertStockCode As Array = mdlCalvaZa.ReadAlert()
-        Dim alertCode As String = ""
-        For i As Integer = 0 To alertStockCode.Length - 1
-            ' The condition is true only when the code is not yet in alertCode, so each code is
-            ' requested once. The string keeps a trailing comma, e.g. "a,b,".
-            If Not alertCode.IndexOf(alertStockCode(i)(1)) <> -1 Then
-                alertCode += alertStockCode(i)(1) + ","
-            End If
-        Next
         Dim sahare As StockInfoHelper.CalvaZa
         sahare = New StockInfoHelper.CalvaZa()
         Dim alertInfo As String = ""
-        ' Any exception while fetching or comparing ends the checks. Text gathered up to that
-        ' point is still reported, and an empty string means nothing matched.
+        ' Any exception while reading the alerts, fetching or comparing ends the checks: a missing
+        ' StockAlert.xml, or one with no alert, reports nothing. Text gathered up to that point is
+        ' still reported, and an empty string means nothing matched.
         Try
+            ' Each alert entry is an array whose element 1 is the stock code. Elements 2, 3 and 4 are
+            ' passed to checkAlert in reverse order.
+            Dim alertStockCode As Array = mdlCalvaZa.ReadAlert()
+            Dim alertCode As String = ""
+            For i As Integer = 0 To alertStockCode.Length - 1
+                ' The condition is true only when the code is not yet in alertCode, so each code is
+                ' requested once. The string keeps a trailing comma, e.g. "a,b,".
+                If Not alertCode.IndexOf(alertStockCode(i)(1)) <> -1 Then
+                    alertCode += alertStockCode(i)(1) + ","
+                End If
+            Next
             Dim stocks() As Stock = sahare.GetStock(alertCode)
             For i As Integer = 0 To alertStockCode.Length - 1
                 ' Every alert is compared against every returned stock by code, so several alerts

@@ -55,7 +55,7 @@ Partial Public Class frmStockInfo
     ''' the list background is black. The text comparison runs first, so equal strings never
     ''' reach Double.Parse. Unequal non-numeric text throws a FormatException.
     ''' </summary>
-    Private Function getColor(ByVal price As String, ByVal yestoday As String) As Color
+    Friend Shared Function getColor(ByVal price As String, ByVal yestoday As String) As Color
         If price = yestoday Then
             Return Color.Silver
         ElseIf Double.Parse(price) = 0.0 Then

@@ -22,7 +22,7 @@ Module mdlConstant
     ''' flags.
     ''' </summary>
     Public strScroll As String = "30"
-    Public strFresh As String = "300000"
+    Public strFresh As String = "30000"
     Public strShow As String = "1"
     Public strOpacity As String = "100"
     Public strScrollType As String = "1"
