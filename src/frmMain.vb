@@ -9,10 +9,10 @@ Imports System.Threading
 Public Class frmMain
 
     Private WithEvents calvaZa As cCalvaZa
-    Private main2 As New frmMain2
+    Friend main2 As New frmMain2
     ' One entry per stock: its text and its colour.
-    Private entries As New List(Of KeyValuePair(Of String, Color))
-    Private offset As Integer
+    Friend entries As New List(Of KeyValuePair(Of String, Color))
+    Friend offset As Integer
     Private lineWidth As Single
     Private bossHidden As Boolean
     Private bossKey As String
@@ -236,8 +236,8 @@ Public Class frmMain
     ''' Lock, and toggles the windows at each press; all X calls stay on this thread.
     ''' </summary>
     Private Sub WatchBossKey()
+        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
         Try
-            Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
             Dim root As IntPtr = XDefaultRootWindow(display)
             Dim ev As IntPtr = Marshal.AllocHGlobal(192)
             Dim grabbed As String = ""
@@ -266,8 +266,9 @@ Public Class frmMain
                 End While
                 Thread.Sleep(50)
             Loop Until IsDisposed
-            XCloseDisplay(display)
         Catch ex As Exception
+        Finally
+            XCloseDisplay(display)
         End Try
     End Sub
 

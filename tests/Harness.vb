@@ -32,12 +32,12 @@ Public Module Harness
         server = Process.Start(New ProcessStartInfo("mono", String.Format("StubServer.exe {0} stubdata/quotes.txt stubdata ""{1}"" {2}", port, SetLogFile, Process.GetCurrentProcess().Id)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         server.StandardOutput.ReadLine()
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
-        ServicePointManager.DefaultConnectionLimit = 64
+        ServicePointManager.DefaultConnectionLimit = 1000
     End Sub
 
-    ''' <summary>Pumps messages until the condition holds, for at most ten seconds.</summary>
-    Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
-        Dim until As Date = Now.AddSeconds(10)
+    ''' <summary>Pumps messages until the condition holds, for at most ten seconds or as given.</summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
+        Dim until As Date = Now.AddSeconds(seconds)
         Do Until condition()
             If Now > until Then Return False
             Application.DoEvents()
