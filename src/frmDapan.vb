@@ -9,7 +9,7 @@ Public Class frmDapan
 
     ' Raised on the worker thread: the pictures are set on the UI thread.
     Private Sub calvaZa_GetDapanImgComplete(ByVal img() As System.Drawing.Bitmap) Handles calvaZa.GetDapanImgComplete
-        BeginInvoke(New MethodInvoker(Sub()
+        RunOnUI(Me, New MethodInvoker(Sub()
                                           picSh.Image = img(0)
                                           picSz.Image = img(1)
                                           picShSz.Image = img(2)

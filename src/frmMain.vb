@@ -130,7 +130,9 @@ Public Class frmMain
             ' One line moving left.
             Dim x As Single = Width - offset
             For Each entry As KeyValuePair(Of String, Color) In entries
-                e.Graphics.DrawString(entry.Key, Font, New SolidBrush(entry.Value), x, 5)
+                Using brush As New SolidBrush(entry.Value)
+                    e.Graphics.DrawString(entry.Key, Font, brush, x, 5)
+                End Using
                 x += e.Graphics.MeasureString(entry.Key & "    ", Font).Width
             Next
             lineWidth = x + offset - Width
@@ -139,8 +141,10 @@ Public Class frmMain
             Dim total As Integer = entries.Count * intHeight
             For i As Integer = 0 To entries.Count - 1
                 Dim y As Integer = ((i * intHeight - offset) Mod total + total) Mod total
-                e.Graphics.DrawString(entries(i).Key, Font, New SolidBrush(entries(i).Value), 4, y + 5)
-                e.Graphics.DrawString(entries(i).Key, Font, New SolidBrush(entries(i).Value), 4, y + 5 - total)
+                Using brush As New SolidBrush(entries(i).Value)
+                    e.Graphics.DrawString(entries(i).Key, Font, brush, 4, y + 5)
+                    e.Graphics.DrawString(entries(i).Key, Font, brush, 4, y + 5 - total)
+                End Using
             Next
         End If
     End Sub
@@ -160,7 +164,7 @@ Public Class frmMain
 #Region "cCalvaZa 的事件：在工作线程上触发"
     Private Sub calvaZa_GetStockInfoComplete(ByVal stock() As Stock) Handles calvaZa.GetStockInfoComplete, calvaZa.GetStockInfoFreshComplete
         If stock Is Nothing Then Exit Sub
-        BeginInvoke(New MethodInvoker(Sub()
+        RunOnUI(Me, New MethodInvoker(Sub()
                                           aStock = stock
                                           ShowQuotes()
                                       End Sub))
@@ -168,7 +172,7 @@ Public Class frmMain
 
     Private Sub calvaZa_GetStockJobberComplete(ByVal stockJobber() As StockJobber) Handles calvaZa.GetStockJobberComplete
         If stockJobber Is Nothing Then Exit Sub
-        BeginInvoke(New MethodInvoker(Sub()
+        RunOnUI(Me, New MethodInvoker(Sub()
                                           aStockJobber = stockJobber
                                           strStockJobberInfo = ""
                                           For Each jobber As StockJobber In stockJobber
@@ -180,32 +184,30 @@ Public Class frmMain
     End Sub
 
     Private Sub calvaZa_ChkUpdateComplete(ByVal chk As Boolean) Handles calvaZa.ChkUpdateComplete
-        If chk Then BeginInvoke(New MethodInvoker(Sub() MsgBox("发现新版本，请到 " & strUrl & " 下载。")))
+        If chk Then RunOnUI(Me, New MethodInvoker(Sub() MsgBox("发现新版本，请到 " & strUrl & " 下载。")))
     End Sub
 
     Private Sub calvaZa_ChkUpdate2Complete(ByVal chk As Boolean) Handles calvaZa.ChkUpdate2Complete
-        BeginInvoke(New MethodInvoker(Sub() MsgBox(IIf(chk, "发现新版本，请到 " & strUrl & " 下载。", "已经是最新版本。"))))
+        RunOnUI(Me, New MethodInvoker(Sub() MsgBox(IIf(chk, "发现新版本，请到 " & strUrl & " 下载。", "已经是最新版本。"))))
     End Sub
 
     Private Sub calvaZa_AlertComplete(ByVal alertInfo As String) Handles calvaZa.AlertComplete
         If alertInfo.Equals("") Then Exit Sub
-        BeginInvoke(New MethodInvoker(Sub() ShowAlert(alertInfo)))
+        RunOnUI(Me, New MethodInvoker(Sub() ShowAlert(alertInfo)))
     End Sub
 #End Region
 
     ''' <summary>Shows an alert in the style of strAlert; a click on a status window closes it.</summary>
     Private Sub ShowAlert(ByVal text As String)
         strAlertMsg = text
-        Dim status As New frmStatus
-        AddHandler status.lblStatus.Click, Sub() status.Close()
         Select Case strAlert
             Case "1"
                 Dim notifier As New TaskBarNotifier
                 notifier.Show(strProductName, text, 5000)
-            Case "2"
-                status.Show(text)
-            Case "3"
-                status.ShowDialog(text)
+            Case "2", "3"
+                Dim status As New frmStatus
+                AddHandler status.lblStatus.Click, Sub() status.Close()
+                If strAlert.Equals("2") Then status.Show(text) Else status.ShowDialog(text)
             Case "4"
                 MsgBox(text)
         End Select
@@ -262,7 +264,7 @@ Public Class frmMain
                 End If
                 While XPending(display) > 0
                     XNextEvent(display, ev)
-                    If Marshal.ReadInt32(ev) = 2 Then BeginInvoke(New MethodInvoker(AddressOf ToggleBoss))
+                    If Marshal.ReadInt32(ev) = 2 Then RunOnUI(Me, New MethodInvoker(AddressOf ToggleBoss))
                 End While
                 Thread.Sleep(50)
             Loop Until IsDisposed

@@ -553,6 +553,17 @@ Module mdlCalvaZa
         Return m_strId.Replace(" ", "") '去掉所有空格后返回字符串
     End Function
 
+    ''' <summary>
+    ''' Runs the action on the form's UI thread: cCalvaZa raises its events on worker threads. Once
+    ''' the form is closed the action is dropped.
+    ''' </summary>
+    Public Sub RunOnUI(ByVal form As Control, ByVal action As MethodInvoker)
+        Try
+            form.BeginInvoke(action)
+        Catch ex As InvalidOperationException
+        End Try
+    End Sub
+
     'Log
     Public Sub SaveLog(ByVal ex As Exception)
         Dim sw As StreamWriter = File.AppendText(Application.StartupPath + "\Log.txt")
