@@ -74,8 +74,10 @@ Public Class MainTests
         OpenForm(Of frmStatus)().Close()
     End Sub
 
-    <Fact, Trait("Process", "own")>
+    <Fact>
     Public Sub BossKeyHidesAndShows()
+        ' The watcher grabs the key within 50 ms of the ticker taking up its settings.
+        WaitFor(Function() False, 1)
         For Each visible As Boolean In {False, True}
             Process.Start("xdotool", "key alt+w").WaitForExit()
             Assert.True(WaitFor(Function() main.Visible = visible And main.niTray.Visible = visible))
