@@ -238,6 +238,7 @@ Public Class cCalvaZa
             ' Get the response.  
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             RaiseEvent GetStockPriceImgComplete(img, 1)
         Catch ex As Exception
             ' Any failure in the request, the response or the image decode is reported as Nothing
@@ -251,6 +252,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(strStockDaily & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             RaiseEvent GetStockDailyImgComplete(img, 2)
         Catch ex As Exception
             RaiseEvent GetStockDailyImgComplete(Nothing, 2)
@@ -261,6 +263,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(strStockWeekly & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             RaiseEvent GetStockWeeklyImgComplete(img, 3)
         Catch ex As Exception
             RaiseEvent GetStockWeeklyImgComplete(Nothing, 3)
@@ -271,6 +274,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(strStockMonthly & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             RaiseEvent GetStockMonthlyImgComplete(img, 4)
         Catch ex As Exception
             RaiseEvent GetStockMonthlyImgComplete(Nothing, 4)
@@ -281,6 +285,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(imgSH)
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             RaiseEvent GetSHimgComplete(img)
         Catch ex As Exception
             RaiseEvent GetSHimgComplete(Nothing)
@@ -299,6 +304,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(urlSh)
             Dim response As WebResponse = request.GetResponse()
             Dim img0 As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             img(0) = img0
         Catch ex As Exception
             img(0) = Nothing
@@ -308,6 +314,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(urlSz)
             Dim response As WebResponse = request.GetResponse()
             Dim img1 As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             img(1) = img1
         Catch ex As Exception
             img(1) = Nothing
@@ -317,6 +324,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(urlShSz)
             Dim response As WebResponse = request.GetResponse()
             Dim img2 As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             img(2) = img2
         Catch ex As Exception
             img(2) = Nothing
@@ -402,6 +410,7 @@ Public Class cCalvaZa
             ' Get the response.  
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             stockImg(0) = img
         Catch ex As Exception
             stockImg(0) = Nothing
@@ -410,6 +419,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(strStockDaily & shh & "/day/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             stockImg(1) = img
         Catch ex As Exception
             stockImg(1) = Nothing
@@ -418,6 +428,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(strStockWeekly & shh & "/week/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             stockImg(2) = img
         Catch ex As Exception
             stockImg(2) = Nothing
@@ -426,6 +437,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(strStockMonthly & shh & "/month/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Dim response As WebResponse = request.GetResponse()
             Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+            response.Close()
             stockImg(3) = img
         Catch ex As Exception
             stockImg(3) = Nothing

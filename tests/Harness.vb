@@ -32,7 +32,6 @@ Public Module Harness
         server = Process.Start(New ProcessStartInfo("mono", String.Format("StubServer.exe {0} stubdata/quotes.txt stubdata ""{1}"" {2}", port, SetLogFile, Process.GetCurrentProcess().Id)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         server.StandardOutput.ReadLine()
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
-        ServicePointManager.DefaultConnectionLimit = 1000
     End Sub
 
     ''' <summary>Pumps messages until the condition holds, for at most ten seconds or as given.</summary>

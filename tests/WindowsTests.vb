@@ -133,6 +133,7 @@ Public Class WindowsTests
         Using dapan As New frmDapan
             dapan.Show()
             Assert.True(WaitFor(Function() dapan.picSh.Image IsNot Nothing And dapan.picSz.Image IsNot Nothing And dapan.picShSz.Image IsNot Nothing))
+            Assert.True(CType(dapan.picShSz.Image, Bitmap).GetPixel(0, 0).GetBrightness() > 0.9)
         End Using
     End Sub
 
