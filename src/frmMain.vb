@@ -93,9 +93,10 @@ Public Class frmMain
         Else
             For Each stock As Stock In aStock
                 Dim color As Color = frmStockInfo.getColor(stock.GetPrice, stock.GetYestoday)
-                entries.Add(New KeyValuePair(Of String, Color)(EntryText(stock), color))
+                Dim gains() As String = Gain(stock)
+                entries.Add(New KeyValuePair(Of String, Color)(EntryText(stock, gains), color))
                 Dim row As ListViewItem = main2.lvStock.Items.Add(stock.GetCode)
-                row.SubItems.AddRange(New String() {stock.GetName, stock.GetPrice, stock.GetStatus, stock.GetScale, Gain(stock)(0)})
+                row.SubItems.AddRange(New String() {stock.GetName, stock.GetPrice, stock.GetStatus, stock.GetScale, gains(0)})
                 row.ForeColor = color
             Next
         End If
@@ -114,8 +115,7 @@ Public Class frmMain
         Return New String() {CStr((basis - cost) * Val(stock.GetCount)), rate}
     End Function
 
-    Private Shared Function EntryText(ByVal stock As Stock) As String
-        Dim gains() As String = Gain(stock)
+    Private Shared Function EntryText(ByVal stock As Stock, ByVal gains() As String) As String
         Dim values() As String = {ShortCode(stock.GetCode), stock.GetName, stock.GetYestoday, stock.GetPrice, stock.GetHigh, stock.GetLow, _
                                   stock.GetScale, stock.GetStatus, stock.GetBuy, gains(0), gains(1), stock.GetSell}
         Dim text As String = ""
