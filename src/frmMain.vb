@@ -133,7 +133,7 @@ Public Class frmMain
                 Using brush As New SolidBrush(entry.Value)
                     e.Graphics.DrawString(entry.Key, Font, brush, x, 5)
                 End Using
-                x += e.Graphics.MeasureString(entry.Key & "    ", Font).Width
+                x += e.Graphics.MeasureString(entry.Key, Font).Width + 20
             Next
             lineWidth = x + offset - Width
         Else
