@@ -23,7 +23,7 @@ Public Class frmHarry
     ''' album opens.
     ''' </summary>
     Private Sub MoreButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoreButton.Click
-        System.Diagnostics.Process.Start("http://photos.example/album")
+        OpenUrl("http://photos.example/album")
     End Sub
 
 End Class

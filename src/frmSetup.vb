@@ -426,7 +426,7 @@ Public Class frmSetup
     End Sub
 
     Private Sub btnBBS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBBS.Click
-        System.Diagnostics.Process.Start("http://www.stockticker.example/wenchuan.asp")
+        OpenUrl("http://www.stockticker.example/wenchuan.asp")
     End Sub
 
     ''' <summary>

@@ -300,9 +300,9 @@ Partial Public Class frmStockInfo
             ' nothing is selected, but grpButton is disabled in that state, and any exception
             ' is logged.
             Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            ' Process.Start with a URL opens the page in the user's default browser, outside
+            ' OpenUrl opens the page in the user's default browser, outside
             ' this form.
-            System.Diagnostics.Process.Start("http://money.finance.sina.com.cn/corp/go.php/vCI_CorpInfo/stockid/" + stockcode + ".phtml")
+            OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vCI_CorpInfo/stockid/" + stockcode + ".phtml")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -311,7 +311,7 @@ Partial Public Class frmStockInfo
     Private Sub btnCWZB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCWZB.Click
         Try
             Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            System.Diagnostics.Process.Start("http://money.finance.sina.com.cn/corp/go.php/vFD_FinancialGuideLine/stockid/" + stockcode + "/displaytype/4.phtml")
+            OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vFD_FinancialGuideLine/stockid/" + stockcode + "/displaytype/4.phtml")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -320,7 +320,7 @@ Partial Public Class frmStockInfo
     Private Sub btnGDJG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGDJG.Click
         Try
             Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            System.Diagnostics.Process.Start("http://money.finance.sina.com.cn/corp/go.php/vCI_StockHolder/stockid/" + stockcode + "/displaytype/30.phtml")
+            OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vCI_StockHolder/stockid/" + stockcode + "/displaytype/30.phtml")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -329,7 +329,7 @@ Partial Public Class frmStockInfo
     Private Sub btnGGQJ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGGQJ.Click
         Try
             Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            System.Diagnostics.Process.Start("http://finance.sina.com.cn/stock/message/sogusina/sogu" + stockcode + ".htm")
+            OpenUrl("http://finance.sina.com.cn/stock/message/sogusina/sogu" + stockcode + ".htm")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -338,7 +338,7 @@ Partial Public Class frmStockInfo
     Private Sub btnYJYG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYJYG.Click
         Try
             Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            System.Diagnostics.Process.Start("http://money.finance.sina.com.cn/corp/go.php/vFD_AchievementNotice/stockid/" + stockcode + ".phtml")
+            OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vFD_AchievementNotice/stockid/" + stockcode + ".phtml")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -347,7 +347,7 @@ Partial Public Class frmStockInfo
     Private Sub btnZXGG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZXGG.Click
         Try
             Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            System.Diagnostics.Process.Start("http://money.finance.sina.com.cn/corp/go.php/vCB_AllBulletin/stockid/" + stockcode + ".phtml")
+            OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vCB_AllBulletin/stockid/" + stockcode + ".phtml")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -356,7 +356,7 @@ Partial Public Class frmStockInfo
     Private Sub btnLHB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLHB.Click
         Try
             ' This page and the one opened by btnZDB do not depend on the selected stock.
-            System.Diagnostics.Process.Start("http://biz.finance.sina.com.cn/data_reveal/index.php")
+            OpenUrl("http://biz.finance.sina.com.cn/data_reveal/index.php")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -365,7 +365,7 @@ Partial Public Class frmStockInfo
     Private Sub btnFXPJ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFXPJ.Click
         Try
             Dim stockcode As Object = lvStock.SelectedItems(0).Text
-            System.Diagnostics.Process.Start("http://finance.sina.com.cn/realstock/company/" + stockcode + "/zjld.shtml")
+            OpenUrl("http://finance.sina.com.cn/realstock/company/" + stockcode + "/zjld.shtml")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -374,7 +374,7 @@ Partial Public Class frmStockInfo
     Private Sub btnCCFX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCCFX.Click
         Try
             Dim stockcode As Object = lvStock.SelectedItems(0).Text
-            System.Diagnostics.Process.Start("http://bill.finance.sina.com.cn/bill/hold_statist.php?stock_code=" + stockcode + "")
+            OpenUrl("http://bill.finance.sina.com.cn/bill/hold_statist.php?stock_code=" + stockcode + "")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -383,7 +383,7 @@ Partial Public Class frmStockInfo
     Private Sub btnCJMX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCJMX.Click
         Try
             Dim stockcode As Object = lvStock.SelectedItems(0).Text
-            System.Diagnostics.Process.Start("http://bill.finance.sina.com.cn/bill/trade_item.php?stock_code=" + stockcode + "")
+            OpenUrl("http://bill.finance.sina.com.cn/bill/trade_item.php?stock_code=" + stockcode + "")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -392,7 +392,7 @@ Partial Public Class frmStockInfo
     Private Sub btnDDZZ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDDZZ.Click
         Try
             Dim stockcode As Object = lvStock.SelectedItems(0).Text
-            System.Diagnostics.Process.Start("http://bill.finance.sina.com.cn/bill/detail.php?stock_code=" + stockcode + "&bill_size=40000")
+            OpenUrl("http://bill.finance.sina.com.cn/bill/detail.php?stock_code=" + stockcode + "&bill_size=40000")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -401,7 +401,7 @@ Partial Public Class frmStockInfo
     Private Sub btnTopView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTopView.Click
         Try
             Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            System.Diagnostics.Process.Start("http://www.ministock.cn/topview.asp?code=" + stockcode + "")
+            OpenUrl("http://www.ministock.cn/topview.asp?code=" + stockcode + "")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -410,7 +410,7 @@ Partial Public Class frmStockInfo
     Private Sub btnGBLT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGBLT.Click
         Try
             Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            System.Diagnostics.Process.Start("http://guba.eastmoney.com/" + stockcode + ",guba.html")
+            OpenUrl("http://guba.eastmoney.com/" + stockcode + ",guba.html")
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -418,7 +418,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnZDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZDB.Click
         Try
-            System.Diagnostics.Process.Start("http://finance.sina.com.cn/realstock/")
+            OpenUrl("http://finance.sina.com.cn/realstock/")
         Catch ex As Exception
             SaveLog(ex)
         End Try

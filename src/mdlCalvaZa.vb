@@ -564,6 +564,18 @@ Module mdlCalvaZa
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Opens the URL in the user's browser. Mono's Process.Start(url) throws on Linux; xdg-open,
+    ''' started with the URL, opens it there.
+    ''' </summary>
+    Public Sub OpenUrl(ByVal url As String)
+        Try
+            Process.Start(url)
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("xdg-open", url)
+        End Try
+    End Sub
+
     'Log
     Public Sub SaveLog(ByVal ex As Exception)
         Dim sw As StreamWriter = File.AppendText(Application.StartupPath + "\Log.txt")

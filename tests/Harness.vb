@@ -45,6 +45,17 @@ Public Module Harness
         Return True
     End Function
 
+    ''' <summary>Clicks the first link of the label.</summary>
+    Public Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ''' <summary>Waits for stubs/xdg-open, the system browser, to record the URL.</summary>
+    Public Function BrowserOpened(ByVal url As String) As Boolean
+        Dim log As String = Environment.GetEnvironmentVariable("XDG_OPEN_LOG")
+        Return WaitFor(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Contains(url))
+    End Function
+
     Public Function OpenForm(Of T As Form)() As T
         For Each form As Form In Application.OpenForms
             If TypeOf form Is T Then Return form

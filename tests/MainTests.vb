@@ -75,6 +75,21 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub StockInfoShowsTheSelectedQuoteAndOpensItsPagesAndCharts()
+        main.mnuStockInfo.PerformClick()
+        Using info As frmStockInfo = OpenForm(Of frmStockInfo)()
+            info.lvStock.Items(0).Selected = True
+            Assert.Equal("10.35", info.lblPrice.Text)
+            Assert.Equal(Color.Red, info.lblPrice.ForeColor)
+            Assert.Equal("4500", info.lblSellHand5.Text)
+            info.btnGSJJ.PerformClick()
+            Assert.True(BrowserOpened("http://money.finance.sina.com.cn/corp/go.php/vCI_CorpInfo/stockid/600000.phtml"))
+            ClickLink(info.linkDayK)
+            Assert.Equal("http://www.quotes.example/charts/dayK.asp?stock=sh600000", info.webImg.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BossKeyHidesAndShows()
         ' The watcher grabs the key within 50 ms of the ticker taking up its settings.
         WaitFor(Function() False, 1)

@@ -21,6 +21,8 @@ Public Class WindowsTests
             Assert.Equal(names().OrderBy(Function(n) n, StringComparer.CurrentCulture).ToArray(), names())
             click.Invoke(list, {New ColumnClickEventArgs(0)})
             Assert.Equal(names().OrderByDescending(Function(n) n, StringComparer.CurrentCulture).ToArray(), names())
+            ClickLink(about.lblUrl)
+            Assert.True(BrowserOpened(strUrl))
         End Using
     End Sub
 

@@ -76,14 +76,14 @@ Public Class frmAbout
 
     Private Sub lblUrl_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblUrl.LinkClicked
         lblUrl.Links(lblUrl.Links.IndexOf(e.Link)).Visited = True
-        Process.Start(strUrl)
+        OpenUrl(strUrl)
 
     End Sub
 
     Private Sub lblEmail_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblEmail.LinkClicked
         lblEmail.Links(lblEmail.Links.IndexOf(e.Link)).Visited = True
         ' The mailto: prefix makes the shell hand the address to the default mail client.
-        Process.Start("mailto:" & strEmail)
+        OpenUrl("mailto:" & strEmail)
     End Sub
 
     Private Sub AssemblyListView_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles AssemblyListView.ColumnClick
