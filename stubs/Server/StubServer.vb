@@ -21,6 +21,7 @@ Imports System.Xml
 Module StubServer
     Private quotes As New Dictionary(Of String, String())
     Private dataFolder, logFile As String
+    Private ReadOnly drawing As New Object
 
     Sub Main(ByVal args() As String)
         For Each line As String In File.ReadAllLines(args(1), Encoding.UTF8)
@@ -136,12 +137,15 @@ Module StubServer
         Return String.Join(",", New String() {f(0), f(3), (price - prevClose).ToString("0.00"), ((price - prevClose) / prevClose * 100).ToString("0.00"), f(8), f(9)})
     End Function
 
+    ''' <summary>One picture at a time: Mono's System.Drawing crashes the process when threads draw text at once.</summary>
     Private Function Picture(ByVal url As String, ByVal format As ImageFormat) As Byte()
-        Using image As New Bitmap(400, 200), g As Graphics = Graphics.FromImage(image), stream As New MemoryStream
-            g.Clear(Color.White)
-            g.DrawString(url, SystemFonts.DefaultFont, Brushes.Black, New RectangleF(4, 4, 392, 192))
-            image.Save(stream, format)
-            Return stream.ToArray()
-        End Using
+        SyncLock drawing
+            Using image As New Bitmap(400, 200), g As Graphics = Graphics.FromImage(image), stream As New MemoryStream
+                g.Clear(Color.White)
+                g.DrawString(url, SystemFonts.DefaultFont, Brushes.Black, New RectangleF(4, 4, 392, 192))
+                image.Save(stream, format)
+                Return stream.ToArray()
+            End Using
+        End SyncLock
     End Function
 End Module
