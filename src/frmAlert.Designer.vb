@@ -83,7 +83,7 @@ Partial Class frmAlert
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lvAlert, Me.cmbStock, Me.cmbItem, Me.cmbCondition, Me.nudNumber, Me.btnAdd, Me.btnDel, Me.btnSave, Me.btnCancel})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "frmAlert"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "预警设置"
         CType(Me.nudNumber, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

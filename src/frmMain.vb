@@ -326,7 +326,7 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuAbout_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
-        Call New ZensaZo.About.frmAbout(Me).Show()
+        Call New ZensaZo.About.frmAbout(Me).ShowDialog(Me)
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click

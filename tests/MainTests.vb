@@ -102,18 +102,24 @@ Public Class MainTests
     <Fact>
     Public Sub EveryMenuItemOpensItsWindow()
         Dim opened As New List(Of String)
-        For Each item As ToolStripMenuItem In {main.mnuStockSetup, main.mnuSetup, main.mnuOption, main.mnuAlert}
-            Answering(Sub() item.PerformClick(), Sub(form) opened.Add(form.Name))
+        For Each item As ToolStripMenuItem In {main.mnuStockSetup, main.mnuSetup, main.mnuOption, main.mnuAlert, main.mnuAbout}
+            Answering(Sub() item.PerformClick(), Sub(form)
+                                                     opened.Add(form.Name)
+                                                     If Not Screen.PrimaryScreen.Bounds.Contains(form.Bounds) Then opened.Add("off the screen")
+                                                     If TypeOf form Is ZensaZo.About.frmAbout Then
+                                                         CType(form, ZensaZo.About.frmAbout).OKButton.PerformClick()
+                                                         opened.Add(form.DialogResult.ToString())
+                                                     End If
+                                                 End Sub)
         Next
-        Assert.Equal({"frmStockSetup", "frmSetup", "frmOption", "frmAlert"}, opened)
-        For Each item As ToolStripMenuItem In {main.mnuSearch, main.mnuStockInfo, main.mnuDapan, main.mnuRSS, main.mnuAbout}
+        Assert.Equal({"frmStockSetup", "frmSetup", "frmOption", "frmAlert", "frmAbout", "OK"}, opened)
+        For Each item As ToolStripMenuItem In {main.mnuSearch, main.mnuStockInfo, main.mnuDapan, main.mnuRSS}
             item.PerformClick()
         Next
         Assert.NotNull(OpenForm(Of frmSearch)())
         Assert.NotNull(OpenForm(Of frmStockInfo)())
         Assert.NotNull(OpenForm(Of frmDapan)())
         Assert.NotNull(OpenForm(Of frmRSS)())
-        Assert.NotNull(OpenForm(Of ZensaZo.About.frmAbout)())
         For Each form As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot main).ToArray()
             form.Close()
         Next
