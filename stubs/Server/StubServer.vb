@@ -82,7 +82,7 @@ Module StubServer
                 Dim status As String = IIf(answer Is Nothing, "404 Not Found", "200 OK")
                 If answer Is Nothing Then answer = New Byte() {}
                 Send(stream, "HTTP/1.1 " & status & vbCrLf & "Content-Type: " & contentType & vbCrLf & _
-                     "Content-Length: " & answer.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                     "Content-Length: " & answer.Length & vbCrLf & "Connection: close" & vbCrLf & "Proxy-Connection: close" & vbCrLf & vbCrLf)
                 stream.Write(answer, 0, answer.Length)
             End Using
         Catch ex As Exception
