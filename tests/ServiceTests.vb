@@ -39,7 +39,7 @@ Public Class ServiceTests
     Public Sub ChartJobsReportPictures()
         strStockCode = "sh600000"
         Dim calva As New cCalvaZa
-        Dim pictures As New List(Of String)
+        Dim pictures As New Concurrent.ConcurrentBag(Of String)
         AddHandler calva.GetStockPriceImgComplete, Sub(img, pic) If img IsNot Nothing Then pictures.Add("price" & pic)
         AddHandler calva.GetStockDailyImgComplete, Sub(img, pic) If img IsNot Nothing Then pictures.Add("daily" & pic)
         AddHandler calva.GetStockWeeklyImgComplete, Sub(img, pic) If img IsNot Nothing Then pictures.Add("weekly" & pic)
