@@ -118,7 +118,7 @@ Public Class frmSetup
                     aStock(i).GetCount)
                 End If
             Next
-            If aStock.Length > 0 Then
+            If lbStockTmp.Items.Count > 0 Then
                 lbStockTmp.SelectedIndex = 0
             End If
         End If

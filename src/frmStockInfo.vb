@@ -208,10 +208,12 @@ Partial Public Class frmStockInfo
         Else
             lblLow.ForeColor = Color.LimeGreen
         End If
-        If today > costprice Then
+        ' The gain labels follow the price the gain is measured from.
+        Dim basis As Double = IIf(stock.GetScale().Equals("停盘"), yestoday, price)
+        If basis > costprice Then
             lblGain.ForeColor = Color.Red
             lblGainLv.ForeColor = Color.Red
-        ElseIf today = costprice Then
+        ElseIf basis = costprice Then
             lblGain.ForeColor = Color.Black
             lblGainLv.ForeColor = Color.Black
         Else

@@ -22,11 +22,11 @@ Public Class frmStockSetup
                     ' Codes that appear in strSZS are followed indices, so they are not listed as
                     ' stocks. IndexOf matches substrings.
                     If mdlConstant.strSZS.IndexOf(mdlConstant.aStock(i).GetCode) = -1 Then
-                        tmpStock(i) = mdlConstant.aStock(i)
-                        lbStock.Items.Add(tmpStock(i).GetName() & "(" & tmpStock(i).GetCode() & ")")
+                        tmpStock(lbStock.Items.Count) = mdlConstant.aStock(i)
+                        lbStock.Items.Add(mdlConstant.aStock(i).GetName() & "(" & mdlConstant.aStock(i).GetCode() & ")")
                         ' lbStockTmp holds one hidden "code|cost|count" string per row. On OK
                         ' these strings are joined with commas and saved as the stock list.
-                        lbStockTmp.Items.Add(tmpStock(i).GetCode() & "|" & tmpStock(i).GetCostPrice() & "|" & tmpStock(i).GetCount())
+                        lbStockTmp.Items.Add(mdlConstant.aStock(i).GetCode() & "|" & mdlConstant.aStock(i).GetCostPrice() & "|" & mdlConstant.aStock(i).GetCount())
                     End If
 
                 Next
@@ -132,6 +132,8 @@ Public Class frmStockSetup
         vHigh = Double.Parse(stock.GetHigh)
         vLow = Double.Parse(stock.GetLow)
         vCostPrice = Double.Parse(stock.GetCostPrice)
+        ' The gain labels follow the price the gain is measured from.
+        Dim vBasis As Double = IIf(stock.GetScale().Equals("停盘"), vClose, vPrice)
 
         If vPrice > vClose Then lblPrice.ForeColor = Color.Red : Else If vPrice = vClose Then lblPrice.ForeColor = Color.Black : Else lblPrice.ForeColor = Color.LimeGreen
         If vOpen > vClose Then lblToday.ForeColor = Color.Red : Else If vOpen = vClose Then lblToday.ForeColor = Color.Black : Else lblToday.ForeColor = Color.LimeGreen
@@ -140,7 +142,7 @@ Public Class frmStockSetup
         If vHigh > vClose Then lblhigh.ForeColor = Color.Red : Else If vHigh = vClose Then lblhigh.ForeColor = Color.Black : Else lblhigh.ForeColor = Color.LimeGreen
         If vLow > vClose Then lblLow.ForeColor = Color.Red : Else If vLow = vClose Then lblLow.ForeColor = Color.Black : Else lblLow.ForeColor = Color.LimeGreen
 
-        If vOpen > vCostPrice Then lblGain.ForeColor = Color.Red : lblGainLv.ForeColor = Color.Red : Else If vOpen = vCostPrice Then lblGain.ForeColor = Color.Black : lblGainLv.ForeColor = Color.Black : Else lblGain.ForeColor = Color.LimeGreen : lblGainLv.ForeColor = Color.LimeGreen
+        If vBasis > vCostPrice Then lblGain.ForeColor = Color.Red : lblGainLv.ForeColor = Color.Red : Else If vBasis = vCostPrice Then lblGain.ForeColor = Color.Black : lblGainLv.ForeColor = Color.Black : Else lblGain.ForeColor = Color.LimeGreen : lblGainLv.ForeColor = Color.LimeGreen
 
     End Sub
 

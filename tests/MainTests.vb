@@ -82,6 +82,11 @@ Public Class MainTests
             Assert.Equal("10.35", info.lblPrice.Text)
             Assert.Equal(Color.Red, info.lblPrice.ForeColor)
             Assert.Equal("4500", info.lblSellHand5.Text)
+            ' 平安银行 opened above this cost, but its price is below it.
+            aStock(1).SetCostPrice("11.9")
+            info.lvStock.Items(1).Selected = True
+            Assert.Equal(Color.LimeGreen, info.lblGain.ForeColor)
+            info.lvStock.Items(0).Selected = True
             info.btnGSJJ.PerformClick()
             Assert.True(BrowserOpened("http://money.finance.sina.com.cn/corp/go.php/vCI_CorpInfo/stockid/600000.phtml"))
             ClickLink(info.linkDayK)

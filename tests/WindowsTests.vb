@@ -64,26 +64,42 @@ Public Class WindowsTests
         End Using
     End Sub
 
+    ''' <summary>Loads the saved watch list and the followed indices into aStock, as the ticker does.</summary>
+    Private Shared Sub LoadStocks(ByVal indices As String)
+        strSZS = indices
+        Dim calva As New cCalvaZa
+        AddHandler calva.GetStockInfoComplete, Sub(stocks) aStock = stocks
+        calva.GetStockInfo()
+    End Sub
+
     <Fact>
-    Public Sub StockSetupAddsAStockWithItsCostAndCountAndSavesIt()
+    Public Sub StockSetupListsTheSavedStocksAddsOneWithItsCostAndCountAndSavesThem()
+        SetStockXML("sh000001|0|0,sz000001|11.9|100")
+        LoadStocks("sh000001,")
         Using setup As New frmStockSetup, add As New frmAdd
             setup.Show()
+            setup.lbStock.SelectedIndex = 0
+            Assert.Equal("000001", setup.lblCode.Text)
+            ' It opened above its cost, but its price is below it.
+            Assert.Equal(Color.LimeGreen, setup.lblGain.ForeColor)
             add.Owner = setup
             add.Show()
             add.tcbCode.Text = "600036"
             add.txtCostPrice.Text = "30.5"
             add.txtCount.Text = "200"
             Assert.Equal("", Answering(Sub() add.btnAdd.PerformClick()))
-            Assert.Equal("招商银行(sh600036)", setup.lbStock.Items(0))
-            Assert.Equal("sh600036|30.5|200", setup.lbStockTmp.Items(0))
-            Assert.Equal("30.5", setup.tmpStock(0).GetCostPrice)
+            Assert.Equal("招商银行(sh600036)", setup.lbStock.Items(1))
+            Assert.Equal("sh600036|30.5|200", setup.lbStockTmp.Items(1))
+            Assert.Equal("30.5", setup.tmpStock(1).GetCostPrice)
             setup.btnOK.PerformClick()
-            Assert.Equal("sh600036|30.5|200", GetStockXML())
+            Assert.Equal("sz000001|11.9|100,sh600036|30.5|200", GetStockXML())
         End Using
     End Sub
 
     <Fact>
     Public Sub SetupAddsAStock()
+        ' No stock saved, one index followed.
+        LoadStocks("sh000001,")
         Using setup As New frmSetup, add As New frmAdd
             setup.Show()
             add.Owner = setup
