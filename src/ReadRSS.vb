@@ -10,6 +10,7 @@ Public Class ReadRSS
     Public Function LoadItem() As String
         Dim da As New ArrayList
         Dim doc As New XmlDocument
+        s = ""
         doc.Load(rssurl)
         '命名空间处理
         Dim Itemlist As XmlNodeList = doc.SelectNodes("/rss/channel/item")

@@ -9,8 +9,10 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub NewsFeedListsItemsNumberedWithTheirLinks()
+        Dim feed As New ReadRSS
+        feed.LoadItem()
         Assert.Equal("1. 浦发银行发布年度业绩预告" & vbCrLf & "http://finance.google.cn/news/1" & vbCrLf & vbCrLf & _
-                     "2. 沪深两市成交额回升" & vbCrLf & "http://finance.google.cn/news/2" & vbCrLf & vbCrLf, New ReadRSS().LoadItem())
+                     "2. 沪深两市成交额回升" & vbCrLf & "http://finance.google.cn/news/2" & vbCrLf & vbCrLf, feed.LoadItem())
     End Sub
 
     <Fact>
