@@ -236,10 +236,10 @@ Public Class cCalvaZa
             ' Get data from a Web page.
             Dim request As WebRequest = WebRequest.Create(strStockPrice & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             ' Get the response.  
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            RaiseEvent GetStockPriceImgComplete(img, 1)
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                RaiseEvent GetStockPriceImgComplete(img, 1)
+            End Using
         Catch ex As Exception
             ' Any failure in the request, the response or the image decode is reported as Nothing
             ' rather than thrown, so the handler always gets a callback.
@@ -250,10 +250,10 @@ Public Class cCalvaZa
         Try
             ' Get data from a Web page.
             Dim request As WebRequest = WebRequest.Create(strStockDaily & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            RaiseEvent GetStockDailyImgComplete(img, 2)
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                RaiseEvent GetStockDailyImgComplete(img, 2)
+            End Using
         Catch ex As Exception
             RaiseEvent GetStockDailyImgComplete(Nothing, 2)
         End Try
@@ -261,10 +261,10 @@ Public Class cCalvaZa
     Public Sub GetStockWeeklyImg()
         Try
             Dim request As WebRequest = WebRequest.Create(strStockWeekly & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            RaiseEvent GetStockWeeklyImgComplete(img, 3)
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                RaiseEvent GetStockWeeklyImgComplete(img, 3)
+            End Using
         Catch ex As Exception
             RaiseEvent GetStockWeeklyImgComplete(Nothing, 3)
         End Try
@@ -272,10 +272,10 @@ Public Class cCalvaZa
     Public Sub GetStockMonthlyImg()
         Try
             Dim request As WebRequest = WebRequest.Create(strStockMonthly & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            RaiseEvent GetStockMonthlyImgComplete(img, 4)
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                RaiseEvent GetStockMonthlyImgComplete(img, 4)
+            End Using
         Catch ex As Exception
             RaiseEvent GetStockMonthlyImgComplete(Nothing, 4)
         End Try
@@ -283,10 +283,10 @@ Public Class cCalvaZa
     Public Sub GetSHImg()
         Try
             Dim request As WebRequest = WebRequest.Create(imgSH)
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            RaiseEvent GetSHimgComplete(img)
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                RaiseEvent GetSHimgComplete(img)
+            End Using
         Catch ex As Exception
             RaiseEvent GetSHimgComplete(Nothing)
         End Try
@@ -302,30 +302,30 @@ Public Class cCalvaZa
 
         Try
             Dim request As WebRequest = WebRequest.Create(urlSh)
-            Dim response As WebResponse = request.GetResponse()
-            Dim img0 As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            img(0) = img0
+            Using response As WebResponse = request.GetResponse()
+                Dim img0 As New System.Drawing.Bitmap(response.GetResponseStream())
+                img(0) = img0
+            End Using
         Catch ex As Exception
             img(0) = Nothing
         End Try
 
         Try
             Dim request As WebRequest = WebRequest.Create(urlSz)
-            Dim response As WebResponse = request.GetResponse()
-            Dim img1 As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            img(1) = img1
+            Using response As WebResponse = request.GetResponse()
+                Dim img1 As New System.Drawing.Bitmap(response.GetResponseStream())
+                img(1) = img1
+            End Using
         Catch ex As Exception
             img(1) = Nothing
         End Try
 
         Try
             Dim request As WebRequest = WebRequest.Create(urlShSz)
-            Dim response As WebResponse = request.GetResponse()
-            Dim img2 As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            img(2) = img2
+            Using response As WebResponse = request.GetResponse()
+                Dim img2 As New System.Drawing.Bitmap(response.GetResponseStream())
+                img(2) = img2
+            End Using
         Catch ex As Exception
             img(2) = Nothing
         End Try
@@ -408,37 +408,37 @@ Public Class cCalvaZa
             ' Get data from a Web page.
             Dim request As WebRequest = WebRequest.Create(strStockPrice & shh & "/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             ' Get the response.  
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            stockImg(0) = img
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                stockImg(0) = img
+            End Using
         Catch ex As Exception
             stockImg(0) = Nothing
         End Try
         Try
             Dim request As WebRequest = WebRequest.Create(strStockDaily & shh & "/day/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            stockImg(1) = img
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                stockImg(1) = img
+            End Using
         Catch ex As Exception
             stockImg(1) = Nothing
         End Try
         Try
             Dim request As WebRequest = WebRequest.Create(strStockWeekly & shh & "/week/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            stockImg(2) = img
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                stockImg(2) = img
+            End Using
         Catch ex As Exception
             stockImg(2) = Nothing
         End Try
         Try
             Dim request As WebRequest = WebRequest.Create(strStockMonthly & shh & "/month/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
-            Dim response As WebResponse = request.GetResponse()
-            Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-            response.Close()
-            stockImg(3) = img
+            Using response As WebResponse = request.GetResponse()
+                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
+                stockImg(3) = img
+            End Using
         Catch ex As Exception
             stockImg(3) = Nothing
         End Try
