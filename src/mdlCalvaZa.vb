@@ -120,11 +120,12 @@ Module mdlCalvaZa
         Dim aryList As Array
         Dim strList As String = ",,,,,,,,,"
         aryList = strList.Split(",")
+        Dim _xtr As XmlTextReader = Nothing
 
         Try
             Dim fiOption As New FileInfo(Application.StartupPath + "\Option.xml")
             If fiOption.Exists Then
-                Dim _xtr As XmlTextReader = New XmlTextReader(Application.StartupPath + "\Option.xml")
+                _xtr = New XmlTextReader(Application.StartupPath + "\Option.xml")
                 _xtr.XmlResolver = Nothing
                 _xtr.Read()
 
@@ -291,6 +292,7 @@ Module mdlCalvaZa
                 _xtr.Close()
             End If
         Catch ex As Exception
+            If _xtr IsNot Nothing Then _xtr.Close()
             Return Nothing
         End Try
         If aryList(5) = "3" Then
@@ -411,7 +413,7 @@ Module mdlCalvaZa
         code = code.Replace("sh", "").Replace("sz", "")
         If Left(code, 1) = "6" Or Left(code, 1) = "9" Then
             Return "SHA:" + code
-        ElseIf Left(code, 1) = "0" Or Left(code, 1) = "2" Then
+        ElseIf Left(code, 1) = "0" Or Left(code, 1) = "2" Or Left(code, 1) = "3" Then
             Return "SHE:" + code
         End If
     End Function
@@ -424,7 +426,7 @@ Module mdlCalvaZa
     '读取股票配置文件
     Public Sub readFile(ByRef lsvData As ListView)
         Try
-            Dim recordfiles As New StreamReader("stock.dll", Encoding.Default)
+            Dim recordfiles As New StreamReader(Application.StartupPath + "\stock.dll", Encoding.Default)
             Dim mystring As String
             Dim items() As String
             Do

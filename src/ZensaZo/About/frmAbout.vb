@@ -120,6 +120,7 @@ Public Class frmAbout
         ' ShowDialog blocks input to this dialog until the new window closes.
         Dim frmHarry As New frmHarry
         frmHarry.ShowDialog()
+        frmHarry.Dispose()
 
     End Sub
 End Class
