@@ -326,7 +326,9 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuAbout_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
-        Call New ZensaZo.About.frmAbout(Me).ShowDialog(Me)
+        Using about As New ZensaZo.About.frmAbout(Me)
+            about.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
