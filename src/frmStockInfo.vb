@@ -120,42 +120,48 @@ Partial Public Class frmStockInfo
                 ' When the change column reads 停盘, gain is measured from yesterday's close
                 ' instead of the current price. For example, a close of 10.00, a cost of 8.00
                 ' and a count of 500 give a gain of 1000 and a rate of 25.00%.
-                If stock.GetScale().Equals("停盘") Then
-                    lblGain.Text = (Double.Parse(stock.GetYestoday()) - Double.Parse(stock.GetCostPrice())) * Double.Parse(stock.GetCount())
-                    ' The count is compared as text. Only exactly "0" shows a rate of 0; every
-                    ' other count divides by the cost price.
-                    If stock.GetCount().Equals("0") Then
-                        lblGainLv.Text = 0
+                Try
+                    If stock.GetScale().Equals("停盘") Then
+                        lblGain.Text = (Double.Parse(stock.GetYestoday()) - Double.Parse(stock.GetCostPrice())) * Double.Parse(stock.GetCount())
+                        ' The count is compared as text. Only exactly "0" shows a rate of 0; every
+                        ' other count divides by the cost price.
+                        If stock.GetCount().Equals("0") Then
+                            lblGainLv.Text = 0
+                        Else
+                            lblGainLv.Text = ((Double.Parse(stock.GetYestoday()) - Double.Parse(stock.GetCostPrice())) / Double.Parse(stock.GetCostPrice())).ToString("0.00%")
+                        End If
                     Else
-                        lblGainLv.Text = ((Double.Parse(stock.GetYestoday()) - Double.Parse(stock.GetCostPrice())) / Double.Parse(stock.GetCostPrice())).ToString("0.00%")
+                        ' This uses the same formula with the current price. For example, a price
+                        ' of 9.00, a cost of 8.00 and a count of 500 give a gain of 500 and a rate
+                        ' of 12.50%.
+                        lblGain.Text = (Double.Parse(stock.GetPrice()) - Double.Parse(stock.GetCostPrice())) * Double.Parse(stock.GetCount())
+                        If stock.GetCount().Equals("0") Then
+                            lblGainLv.Text = 0
+                        Else
+                            lblGainLv.Text = ((Double.Parse(stock.GetPrice()) - Double.Parse(stock.GetCostPrice())) / Double.Parse(stock.GetCostPrice())).ToString("0.00%")
+                        End If
                     End If
-                Else
-                    ' This uses the same formula with the current price. For example, a price
-                    ' of 9.00, a cost of 8.00 and a count of 500 give a gain of 500 and a rate
-                    ' of 12.50%.
-                    lblGain.Text = (Double.Parse(stock.GetPrice()) - Double.Parse(stock.GetCostPrice())) * Double.Parse(stock.GetCount())
-                    If stock.GetCount().Equals("0") Then
-                        lblGainLv.Text = 0
-                    Else
-                        lblGainLv.Text = ((Double.Parse(stock.GetPrice()) - Double.Parse(stock.GetCostPrice())) / Double.Parse(stock.GetCostPrice())).ToString("0.00%")
-                    End If
-                End If
+                Catch ex As Exception
+                    ' An empty or non-numeric cost or count leaves no gain to show.
+                    lblGain.Text = "" : lblGainLv.Text = ""
+                    SaveLog(ex)
+                End Try
                 setColor(stock)
             Else
                 Me.grpButton.Enabled = False
                 Me.panelLink.Enabled = False
             End If
         Catch ex As Exception
-            ' Any parse failure above lands here and is only logged. Labels already assigned
-            ' show the new stock, later ones still show the previous stock, and setColor is
-            ' not reached.
+            ' A price that setColor cannot parse lands here and is only logged. The labels then
+            ' show the new stock in the previous stock's colors.
             SaveLog(ex)
         End Try
     End Sub
     ''' <summary>
     ''' Colors the detail labels against yesterday's close: Red when above, Black when equal,
-    ''' LimeGreen when below. All eight values are parsed with Double.Parse before any color is
-    ''' set, so one non-numeric field throws before any label changes.
+    ''' LimeGreen when below. The seven prices are parsed with Double.Parse before any color is
+    ''' set, so one non-numeric price throws before any label changes. The cost price is read
+    ''' with Val, so a stock without one is still colored.
     ''' </summary>
     Private Sub setColor(ByVal stock As Stock)
         Dim price As Double = Double.Parse(stock.GetPrice())
@@ -165,7 +171,7 @@ Partial Public Class frmStockInfo
         Dim sell As Double = Double.Parse(stock.GetSell())
         Dim high As Double = Double.Parse(stock.GetHigh())
         Dim low As Double = Double.Parse(stock.GetLow())
-        Dim costprice As Double = Double.Parse(stock.GetCostPrice())
+        Dim costprice As Double = Val(stock.GetCostPrice())
         If price > yestoday Then
             lblPrice.ForeColor = System.Drawing.Color.Red
         ElseIf stock.GetPrice() = stock.GetYestoday() Then

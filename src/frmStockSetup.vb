@@ -89,24 +89,30 @@ Public Class frmStockSetup
                 ' When the scale is "停盘", gain is measured from yesterday's close instead of the
                 ' current price. For example, close 10, cost 8 and count 100 give a gain of 200
                 ' and a rate of 25.00%.
-                If newStock.GetScale().Equals("停盘") Then
-                    lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
-                    ' The count is compared as text. Only the exact string "0" shows a rate of 0.
-                    If newStock.GetCount.Equals("0") Then
-                        lblGainLv.Text = CStr(0)
-                    Else
-                        lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
-                    End If
+                Try
+                    If newStock.GetScale().Equals("停盘") Then
+                        lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        ' The count is compared as text. Only the exact string "0" shows a rate of 0.
+                        If newStock.GetCount.Equals("0") Then
+                            lblGainLv.Text = CStr(0)
+                        Else
+                            lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        End If
 
-                Else
-                    lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
-
-                    If newStock.GetCount.Equals("0") Then
-                        lblGainLv.Text = CStr(0)
                     Else
-                        lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+
+                        If newStock.GetCount.Equals("0") Then
+                            lblGainLv.Text = CStr(0)
+                        Else
+                            lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        End If
                     End If
-                End If
+                Catch ex As Exception
+                    ' An empty or non-numeric cost or count leaves no gain to show.
+                    lblGain.Text = "" : lblGainLv.Text = ""
+                    SaveLog(ex)
+                End Try
                 ' Any Double.Parse failure in setColor is caught and logged by the Try here.
                 Call setColor(newStock)
 
@@ -120,7 +126,8 @@ Public Class frmStockSetup
 
     ''' <summary>
     ''' Each price is coloured against yesterday's close: red above, black equal, LimeGreen below.
-    ''' Every field must parse as a Double, otherwise this throws.
+    ''' Every price must parse as a Double, otherwise this throws. The cost price is read with Val,
+    ''' so a stock without one is still coloured.
     ''' </summary>
     Public Sub setColor(ByVal stock As StockInfoHelper.Stock)
         Dim vPrice, vBuy, vSell, vOpen, vClose, vHigh, vLow, vCostPrice As Double
@@ -131,7 +138,7 @@ Public Class frmStockSetup
         vSell = Double.Parse(stock.GetSell)
         vHigh = Double.Parse(stock.GetHigh)
         vLow = Double.Parse(stock.GetLow)
-        vCostPrice = Double.Parse(stock.GetCostPrice)
+        vCostPrice = Val(stock.GetCostPrice)
         ' The gain labels follow the price the gain is measured from.
         Dim vBasis As Double = IIf(stock.GetScale().Equals("停盘"), vClose, vPrice)
 
@@ -278,23 +285,29 @@ Public Class frmStockSetup
                 lblCB.Text = newStock.GetCostPrice()
                 lblCount.Text = newStock.GetCount()
 
-                If newStock.GetScale().Equals("停盘") Then
-                    lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
-                    If newStock.GetCount.Equals("0") Then
-                        lblGainLv.Text = CStr(0)
-                    Else
-                        lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
-                    End If
+                Try
+                    If newStock.GetScale().Equals("停盘") Then
+                        lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        If newStock.GetCount.Equals("0") Then
+                            lblGainLv.Text = CStr(0)
+                        Else
+                            lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        End If
 
-                Else
-                    lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
-
-                    If newStock.GetCount.Equals("0") Then
-                        lblGainLv.Text = CStr(0)
                     Else
-                        lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+
+                        If newStock.GetCount.Equals("0") Then
+                            lblGainLv.Text = CStr(0)
+                        Else
+                            lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        End If
                     End If
-                End If
+                Catch ex As Exception
+                    ' An empty or non-numeric cost or count leaves no gain to show.
+                    lblGain.Text = "" : lblGainLv.Text = ""
+                    SaveLog(ex)
+                End Try
                 Call setColor(newStock)
 
             
@@ -358,23 +371,29 @@ Public Class frmStockSetup
                 lblCB.Text = newStock.GetCostPrice()
                 lblCount.Text = newStock.GetCount()
 
-                If newStock.GetScale().Equals("停盘") Then
-                    lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
-                    If newStock.GetCount.Equals("0") Then
-                        lblGainLv.Text = CStr(0)
-                    Else
-                        lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
-                    End If
+                Try
+                    If newStock.GetScale().Equals("停盘") Then
+                        lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        If newStock.GetCount.Equals("0") Then
+                            lblGainLv.Text = CStr(0)
+                        Else
+                            lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        End If
 
-                Else
-                    lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
-
-                    If newStock.GetCount.Equals("0") Then
-                        lblGainLv.Text = CStr(0)
                     Else
-                        lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+
+                        If newStock.GetCount.Equals("0") Then
+                            lblGainLv.Text = CStr(0)
+                        Else
+                            lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
+                        End If
                     End If
-                End If
+                Catch ex As Exception
+                    ' An empty or non-numeric cost or count leaves no gain to show.
+                    lblGain.Text = "" : lblGainLv.Text = ""
+                    SaveLog(ex)
+                End Try
                 Call setColor(newStock)
 
              
