@@ -63,10 +63,10 @@ Public Class cCalvaZa
     '定义“GetStockInfo”事件的委托
     Public Event GetStockInfoComplete(ByVal stock() As Stock)
     Public Event GetStockInfoFreshComplete(ByVal stock() As Stock)
-    Public Event GetStockPriceImgComplete(ByVal img1 As System.Drawing.Bitmap, ByVal pic As Integer)
-    Public Event GetStockDailyImgComplete(ByVal img2 As System.Drawing.Bitmap, ByVal pic As Integer)
-    Public Event GetStockWeeklyImgComplete(ByVal img3 As System.Drawing.Bitmap, ByVal pic As Integer)
-    Public Event GetStockMonthlyImgComplete(ByVal img4 As System.Drawing.Bitmap, ByVal pic As Integer)
+    Public Event GetStockPriceImgComplete(ByVal img As System.Drawing.Bitmap, ByVal pic As Integer)
+    Public Event GetStockDailyImgComplete(ByVal img As System.Drawing.Bitmap, ByVal pic As Integer)
+    Public Event GetStockWeeklyImgComplete(ByVal img As System.Drawing.Bitmap, ByVal pic As Integer)
+    Public Event GetStockMonthlyImgComplete(ByVal img As System.Drawing.Bitmap, ByVal pic As Integer)
     Public Event GetDapanImgComplete(ByVal img() As System.Drawing.Bitmap)
     Public Event ChkUpdateComplete(ByVal chk As Boolean)
     Public Event ChkUpdate2Complete(ByVal chk As Boolean)
@@ -107,7 +107,6 @@ Public Class cCalvaZa
         Dim lists As String
         Dim listItems() As String
         Dim stockItem() As String
-        Dim stockItem1() As String
         Dim stockCode As String
         Dim stocks() As Stock = Nothing
         ' The stored list is comma-separated "code|cost|count" entries, e.g. "a|10.5|200,b|0|0".
@@ -148,18 +147,17 @@ Public Class cCalvaZa
         If stockCode.Equals("") Then
             RaiseEvent GetStockInfoComplete(Nothing)
         End If
-        stocks = Nothing
-        Dim sahare As StockInfoHelper.CalvaZa
-        sahare = New StockInfoHelper.CalvaZa()
-        stocks = sahare.GetStock(stockCode)
+        Dim helper As StockInfoHelper.CalvaZa
+        helper = New StockInfoHelper.CalvaZa()
+        stocks = helper.GetStock(stockCode)
         ' This relies on stocks(i) belonging to listItems(i). An entry missing a field, or a
         ' shorter result, throws inside the Try and is skipped, so that stock keeps no cost or
         ' count and the loop goes on.
         For i As Integer = 0 To listItems.Length - 1
-            stockItem1 = listItems(i).Split("|")
+            stockItem = listItems(i).Split("|")
             Try
-                stocks(i).SetCostPrice(stockItem1(1))
-                stocks(i).SetCount(stockItem1(2))
+                stocks(i).SetCostPrice(stockItem(1))
+                stocks(i).SetCount(stockItem(2))
             Catch ex As Exception
 
             End Try
@@ -177,7 +175,6 @@ Public Class cCalvaZa
         Dim lists As String
         Dim listItems() As String
         Dim stockItem() As String
-        Dim stockItem1() As String
         Dim stockCode As String
         Dim stocks() As Stock = Nothing
         lists = mdlCalvaZa.GetStockXML
@@ -210,16 +207,15 @@ Public Class cCalvaZa
         If stockCode.Equals("") Then
             RaiseEvent GetStockInfoComplete(Nothing)
         End If
-        stocks = Nothing
-        Dim sahare As StockInfoHelper.CalvaZa
-        sahare = New StockInfoHelper.CalvaZa()
-        stocks = sahare.GetStock(stockCode)
+        Dim helper As StockInfoHelper.CalvaZa
+        helper = New StockInfoHelper.CalvaZa()
+        stocks = helper.GetStock(stockCode)
         ' As in GetStockInfo, cost and count are matched by position, and a bad entry is skipped.
         For i As Integer = 0 To listItems.Length - 1
-            stockItem1 = listItems(i).Split("|")
+            stockItem = listItems(i).Split("|")
             Try
-                stocks(i).SetCostPrice(stockItem1(1))
-                stocks(i).SetCount(stockItem1(2))
+                stocks(i).SetCostPrice(stockItem(1))
+                stocks(i).SetCount(stockItem(2))
             Catch ex As Exception
 
             End Try
@@ -234,7 +230,7 @@ Public Class cCalvaZa
     Public Sub GetStockPriceImg()
         Try
             ' Get data from a Web page.
-            Dim request As WebRequest = WebRequest.Create(strStockPrice & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
+            Dim request As WebRequest = WebRequest.Create(strStockPrice & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             ' Get the response.  
             Using response As WebResponse = request.GetResponse()
                 Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
@@ -249,7 +245,7 @@ Public Class cCalvaZa
     Public Sub GetStockDailyImg()
         Try
             ' Get data from a Web page.
-            Dim request As WebRequest = WebRequest.Create(strStockDaily & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
+            Dim request As WebRequest = WebRequest.Create(strStockDaily & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Using response As WebResponse = request.GetResponse()
                 Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
                 RaiseEvent GetStockDailyImgComplete(img, 2)
@@ -260,7 +256,7 @@ Public Class cCalvaZa
     End Sub
     Public Sub GetStockWeeklyImg()
         Try
-            Dim request As WebRequest = WebRequest.Create(strStockWeekly & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
+            Dim request As WebRequest = WebRequest.Create(strStockWeekly & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Using response As WebResponse = request.GetResponse()
                 Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
                 RaiseEvent GetStockWeeklyImgComplete(img, 3)
@@ -271,7 +267,7 @@ Public Class cCalvaZa
     End Sub
     Public Sub GetStockMonthlyImg()
         Try
-            Dim request As WebRequest = WebRequest.Create(strStockMonthly & "" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
+            Dim request As WebRequest = WebRequest.Create(strStockMonthly & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Using response As WebResponse = request.GetResponse()
                 Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
                 RaiseEvent GetStockMonthlyImgComplete(img, 4)
@@ -303,8 +299,7 @@ Public Class cCalvaZa
         Try
             Dim request As WebRequest = WebRequest.Create(urlSh)
             Using response As WebResponse = request.GetResponse()
-                Dim img0 As New System.Drawing.Bitmap(response.GetResponseStream())
-                img(0) = img0
+                img(0) = New System.Drawing.Bitmap(response.GetResponseStream())
             End Using
         Catch ex As Exception
             img(0) = Nothing
@@ -313,8 +308,7 @@ Public Class cCalvaZa
         Try
             Dim request As WebRequest = WebRequest.Create(urlSz)
             Using response As WebResponse = request.GetResponse()
-                Dim img1 As New System.Drawing.Bitmap(response.GetResponseStream())
-                img(1) = img1
+                img(1) = New System.Drawing.Bitmap(response.GetResponseStream())
             End Using
         Catch ex As Exception
             img(1) = Nothing
@@ -323,8 +317,7 @@ Public Class cCalvaZa
         Try
             Dim request As WebRequest = WebRequest.Create(urlShSz)
             Using response As WebResponse = request.GetResponse()
-                Dim img2 As New System.Drawing.Bitmap(response.GetResponseStream())
-                img(2) = img2
+                img(2) = New System.Drawing.Bitmap(response.GetResponseStream())
             End Using
         Catch ex As Exception
             img(2) = Nothing
@@ -347,16 +340,15 @@ Public Class cCalvaZa
 
     Public Sub GetStockJobber()
         Dim jobbers() As StockJobber
-        jobbers = Nothing
-        Dim sahare As StockInfoHelper.CalvaZa
-        sahare = New StockInfoHelper.CalvaZa()
-        jobbers = sahare.GetStockJobber(strStockJobber)
+        Dim helper As StockInfoHelper.CalvaZa
+        helper = New StockInfoHelper.CalvaZa()
+        jobbers = helper.GetStockJobber(strStockJobber)
         RaiseEvent GetStockJobberComplete(jobbers)
     End Sub
 
     Public Sub Alert()
-        Dim sahare As StockInfoHelper.CalvaZa
-        sahare = New StockInfoHelper.CalvaZa()
+        Dim helper As StockInfoHelper.CalvaZa
+        helper = New StockInfoHelper.CalvaZa()
         Dim alertInfo As String = ""
         ' Any exception while reading the alerts, fetching or comparing ends the checks: a missing
         ' StockAlert.xml, or one with no alert, reports nothing. Text gathered up to that point is
@@ -373,14 +365,13 @@ Public Class cCalvaZa
                     alertCode += alertStockCode(i)(1) + ","
                 End If
             Next
-            Dim stocks() As Stock = sahare.GetStock(alertCode)
+            Dim stocks() As Stock = helper.GetStock(alertCode)
             For i As Integer = 0 To alertStockCode.Length - 1
                 ' Every alert is compared against every returned stock by code, so several alerts
                 ' on one code are each checked.
                 For j As Integer = 0 To stocks.Length - 1
                     If alertStockCode(i)(1).Equals(stocks(j).GetCode) Then
-                        Dim complete As String = ""
-                        complete = mdlCalvaZa.checkAlert(stocks(j), alertStockCode(i)(4), alertStockCode(i)(3), alertStockCode(i)(2)) '將警示股票判斷是否要顯示
+                        Dim complete As String = mdlCalvaZa.checkAlert(stocks(j), alertStockCode(i)(4), alertStockCode(i)(3), alertStockCode(i)(2)) '將警示股票判斷是否要顯示
                         If Not complete.Equals("") Then
                             alertInfo += complete
                         End If
@@ -409,8 +400,7 @@ Public Class cCalvaZa
             Dim request As WebRequest = WebRequest.Create(strStockPrice & shh & "/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             ' Get the response.  
             Using response As WebResponse = request.GetResponse()
-                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-                stockImg(0) = img
+                stockImg(0) = New System.Drawing.Bitmap(response.GetResponseStream())
             End Using
         Catch ex As Exception
             stockImg(0) = Nothing
@@ -418,8 +408,7 @@ Public Class cCalvaZa
         Try
             Dim request As WebRequest = WebRequest.Create(strStockDaily & shh & "/day/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Using response As WebResponse = request.GetResponse()
-                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-                stockImg(1) = img
+                stockImg(1) = New System.Drawing.Bitmap(response.GetResponseStream())
             End Using
         Catch ex As Exception
             stockImg(1) = Nothing
@@ -427,8 +416,7 @@ Public Class cCalvaZa
         Try
             Dim request As WebRequest = WebRequest.Create(strStockWeekly & shh & "/week/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Using response As WebResponse = request.GetResponse()
-                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-                stockImg(2) = img
+                stockImg(2) = New System.Drawing.Bitmap(response.GetResponseStream())
             End Using
         Catch ex As Exception
             stockImg(2) = Nothing
@@ -436,8 +424,7 @@ Public Class cCalvaZa
         Try
             Dim request As WebRequest = WebRequest.Create(strStockMonthly & shh & "/month/" & mdlCalvaZa.ShortCode(strStockCode) & ".png")
             Using response As WebResponse = request.GetResponse()
-                Dim img As New System.Drawing.Bitmap(response.GetResponseStream())
-                stockImg(3) = img
+                stockImg(3) = New System.Drawing.Bitmap(response.GetResponseStream())
             End Using
         Catch ex As Exception
             stockImg(3) = Nothing
