@@ -12,7 +12,6 @@ Module mdlCalvaZa
     Public Function CheckUpdate() As Boolean
         Dim strUpdataurl As String = Application.StartupPath + "\UpdateList.xml"
         Dim CurrentFileName As String = String.Empty
-        Dim strNodePath As String
         Dim intCount As Integer
         Dim strCompareXmlPath As String
         Dim objXmlFiles As AutoUpdate.XmlFiles = Nothing
@@ -78,17 +77,16 @@ Module mdlCalvaZa
                 _xtr.XmlResolver = Nothing
                 _xtr.Read()
 
-                Dim isMap As Boolean = False '配置版本号节点
-                Dim MapValue As String = "" '调试站点地址
+                Dim isStockCode As Boolean = False 'StockCode 节点
 
                 Do While _xtr.Read
                     Select Case _xtr.NodeType
                         Case XmlNodeType.Element  '开始节点
                             If _xtr.Name = "StockCode" Then
-                                isMap = True
+                                isStockCode = True
                             End If
                         Case XmlNodeType.Text  '节点内容
-                            If isMap = True Then
+                            If isStockCode = True Then
                                 strStock = _xtr.Value
                             End If
                     End Select
@@ -139,17 +137,6 @@ Module mdlCalvaZa
                 Dim bk As Boolean = False 'BossKey
                 Dim szs As Boolean = False '大盘指数
                 Dim Item1 As Boolean = False 'Item1
-
-                Dim strScroll As String = "" '滚动速度值
-                Dim strFresh As String = "" '页面刷新速度值
-                Dim strShowName As String = "" '是否显示名称值
-                Dim strOpacity As String = "" '不透明度值
-                Dim strType As String = "" '滚动方式值
-                Dim strStyle As String = "" '风格值
-                Dim strAlert As String = "" '提示信息值
-                Dim strbk As String = "" 'BossKey
-                Dim strszs As String = "" '大盘指数
-                Dim strItem1 As String = "" 'Item1
 
                 Do While _xtr.Read()
                     Select Case _xtr.NodeType
@@ -335,11 +322,9 @@ Module mdlCalvaZa
         If ds.Tables.Count > 0 Then
             Dim rows As Integer = ds.Tables(0).Rows.Count
             Dim cols As Integer = ds.Tables(0).Columns.Count
-            Dim intCount As Integer = 0
             Dim tmpArray(rows - 1) As Array
             For i As Integer = 0 To rows - 1 Step 1
                 Dim strArr(ds.Tables(0).Columns.Count - 1) As String
-                Dim str_Rows As String = ds.Tables(0).Rows(i).Item(0).ToString()
                 For k As Integer = 0 To cols - 1
                     strArr(k) = ds.Tables(0).Rows(i).Item(k).ToString
                 Next
@@ -433,11 +418,11 @@ Module mdlCalvaZa
                 mystring = recordfiles.ReadLine()
                 If mystring <> "" Then
                     items = mystring.Split("|")
-                    Dim ListPeople As New ListViewItem(items(0))
+                    Dim stockItem As New ListViewItem(items(0))
                     For i As Integer = 1 To items.Length - 1
-                        ListPeople.SubItems.Add(items(i))
+                        stockItem.SubItems.Add(items(i))
                     Next
-                    lsvData.Items.AddRange(New ListViewItem() {ListPeople})
+                    lsvData.Items.AddRange(New ListViewItem() {stockItem})
                 End If
             Loop Until mystring Is Nothing
             recordfiles.Close()
