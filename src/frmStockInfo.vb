@@ -72,7 +72,7 @@ Partial Public Class frmStockInfo
     ''' chart links are disabled again, because their handlers read SelectedItems(0).
     ''' </summary>
     Private Sub lvStock_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvStock.SelectedIndexChanged
-        Dim stock As New Stock()
+        Dim stock As Stock
         Try
             Dim intIndex As Integer = -1
             If lvStock.SelectedItems.Count > 0 Then intIndex = lvStock.SelectedItems(0).Index
@@ -307,7 +307,7 @@ Partial Public Class frmStockInfo
             ' the chart links use the list text unchanged. SelectedItems(0) throws when
             ' nothing is selected, but grpButton is disabled in that state, and any exception
             ' is logged.
-            Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
+            Dim stockcode As String = ShortCode(lvStock.SelectedItems(0).Text)
             ' OpenUrl opens the page in the user's default browser, outside
             ' this form.
             OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vCI_CorpInfo/stockid/" + stockcode + ".phtml")
@@ -318,7 +318,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnCWZB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCWZB.Click
         Try
-            Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
+            Dim stockcode As String = ShortCode(lvStock.SelectedItems(0).Text)
             OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vFD_FinancialGuideLine/stockid/" + stockcode + "/displaytype/4.phtml")
         Catch ex As Exception
             SaveLog(ex)
@@ -327,7 +327,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnGDJG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGDJG.Click
         Try
-            Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
+            Dim stockcode As String = ShortCode(lvStock.SelectedItems(0).Text)
             OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vCI_StockHolder/stockid/" + stockcode + "/displaytype/30.phtml")
         Catch ex As Exception
             SaveLog(ex)
@@ -336,7 +336,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnGGQJ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGGQJ.Click
         Try
-            Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
+            Dim stockcode As String = ShortCode(lvStock.SelectedItems(0).Text)
             OpenUrl("http://finance.sina.com.cn/stock/message/sogusina/sogu" + stockcode + ".htm")
         Catch ex As Exception
             SaveLog(ex)
@@ -345,7 +345,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnYJYG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYJYG.Click
         Try
-            Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
+            Dim stockcode As String = ShortCode(lvStock.SelectedItems(0).Text)
             OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vFD_AchievementNotice/stockid/" + stockcode + ".phtml")
         Catch ex As Exception
             SaveLog(ex)
@@ -354,7 +354,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnZXGG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZXGG.Click
         Try
-            Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
+            Dim stockcode As String = ShortCode(lvStock.SelectedItems(0).Text)
             OpenUrl("http://money.finance.sina.com.cn/corp/go.php/vCB_AllBulletin/stockid/" + stockcode + ".phtml")
         Catch ex As Exception
             SaveLog(ex)
@@ -372,7 +372,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnFXPJ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFXPJ.Click
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             OpenUrl("http://finance.sina.com.cn/realstock/company/" + stockcode + "/zjld.shtml")
         Catch ex As Exception
             SaveLog(ex)
@@ -381,8 +381,8 @@ Partial Public Class frmStockInfo
 
     Private Sub btnCCFX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCCFX.Click
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
-            OpenUrl("http://bill.finance.sina.com.cn/bill/hold_statist.php?stock_code=" + stockcode + "")
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
+            OpenUrl("http://bill.finance.sina.com.cn/bill/hold_statist.php?stock_code=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -390,8 +390,8 @@ Partial Public Class frmStockInfo
 
     Private Sub btnCJMX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCJMX.Click
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
-            OpenUrl("http://bill.finance.sina.com.cn/bill/trade_item.php?stock_code=" + stockcode + "")
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
+            OpenUrl("http://bill.finance.sina.com.cn/bill/trade_item.php?stock_code=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -399,7 +399,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnDDZZ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDDZZ.Click
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             OpenUrl("http://bill.finance.sina.com.cn/bill/detail.php?stock_code=" + stockcode + "&bill_size=40000")
         Catch ex As Exception
             SaveLog(ex)
@@ -408,8 +408,8 @@ Partial Public Class frmStockInfo
 
     Private Sub btnTopView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTopView.Click
         Try
-            Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
-            OpenUrl("http://www.ministock.cn/topview.asp?code=" + stockcode + "")
+            Dim stockcode As String = ShortCode(lvStock.SelectedItems(0).Text)
+            OpenUrl("http://www.ministock.cn/topview.asp?code=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
         End Try
@@ -417,7 +417,7 @@ Partial Public Class frmStockInfo
 
     Private Sub btnGBLT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGBLT.Click
         Try
-            Dim stockcode As Object = ShortCode(lvStock.SelectedItems(0).Text)
+            Dim stockcode As String = ShortCode(lvStock.SelectedItems(0).Text)
             OpenUrl("http://guba.eastmoney.com/" + stockcode + ",guba.html")
         Catch ex As Exception
             SaveLog(ex)
@@ -434,7 +434,7 @@ Partial Public Class frmStockInfo
 
     Private Sub linkFenshi_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkFenshi.LinkClicked
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             ' Charts load into the embedded webImg browser rather than an outside browser, and
             ' use the code as listed.
             webImg.Navigate("http://www.quotes.example/charts/fenshi.asp?stock=" + stockcode)
@@ -444,7 +444,7 @@ Partial Public Class frmStockInfo
     End Sub
     Private Sub link5K_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link5K.LinkClicked
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             webImg.Navigate("http://www.quotes.example/charts/5K.asp?stock=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
@@ -452,7 +452,7 @@ Partial Public Class frmStockInfo
     End Sub
     Private Sub link15K_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link15K.LinkClicked
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             webImg.Navigate("http://www.quotes.example/charts/15K.asp?stock=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
@@ -460,7 +460,7 @@ Partial Public Class frmStockInfo
     End Sub
     Private Sub link30K_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link30K.LinkClicked
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             webImg.Navigate("http://www.quotes.example/charts/30K.asp?stock=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
@@ -468,7 +468,7 @@ Partial Public Class frmStockInfo
     End Sub
     Private Sub linkDayK_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkDayK.LinkClicked
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             webImg.Navigate("http://www.quotes.example/charts/dayK.asp?stock=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
@@ -476,7 +476,7 @@ Partial Public Class frmStockInfo
     End Sub
     Private Sub linkWeekK_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkWeekK.LinkClicked
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             webImg.Navigate("http://www.quotes.example/charts/weekK.asp?stock=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
@@ -484,7 +484,7 @@ Partial Public Class frmStockInfo
     End Sub
     Private Sub linkMonthK_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkMonthK.LinkClicked
         Try
-            Dim stockcode As Object = lvStock.SelectedItems(0).Text
+            Dim stockcode As String = lvStock.SelectedItems(0).Text
             webImg.Navigate("http://www.quotes.example/charts/monthK.asp?stock=" + stockcode)
         Catch ex As Exception
             SaveLog(ex)
