@@ -8,10 +8,10 @@ Public Class frmStockSetup
     Public tmpStock(500) As StockInfoHelper.Stock
 
     Private Sub frmStockSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim myfs As New frmStatus
-        myfs.Show("数据载入中……")
+        Dim _frmStatus As New frmStatus
+        _frmStatus.Show("数据载入中……")
         Call init()
-        myfs.Close()
+        _frmStatus.Close()
     End Sub
 
     Private Sub init()
@@ -67,7 +67,7 @@ Public Class frmStockSetup
         Try
             '在tmpStock中读取上面设置的股票代码（从全局变量读取） 
 
-            Dim newStock As New StockInfoHelper.Stock
+            Dim newStock As StockInfoHelper.Stock
             If lbStockTmp.SelectedIndex > -1 Then
                 newStock = tmpStock(lbStockTmp.SelectedIndex)
                 lblCode.Text = mdlCalvaZa.ShortCode(newStock.GetCode)
@@ -169,8 +169,8 @@ Public Class frmStockSetup
             MsgBox("请选择需要修改的股票")
             Exit Sub
         Else
-            Dim add As New frmEdit
-            add.ShowDialog(Me)
+            Dim edit As New frmEdit
+            edit.ShowDialog(Me)
 
         End If
     End Sub
@@ -180,18 +180,18 @@ Public Class frmStockSetup
             MsgBox("请选择需要删除的股票")
             Exit Sub
         Else
-            Dim tag As Integer
+            Dim index As Integer
             ' The index is taken before removal, while lbStockTmp still mirrors lbStock's
             ' selection.
-            tag = lbStockTmp.SelectedIndex
+            index = lbStockTmp.SelectedIndex
             lbStock.Items.Remove(lbStock.SelectedItem)
-            lbStockTmp.Items.Remove(lbStockTmp.Items.Item(tag))
+            lbStockTmp.Items.Remove(lbStockTmp.Items.Item(index))
 
 
             ' Removing the entry through an ArrayList shrinks tmpStock, so later indices move down
             ' by one in step with both lists.
             Dim arrTmp As New ArrayList(tmpStock)
-            arrTmp.RemoveAt(tag)
+            arrTmp.RemoveAt(index)
             tmpStock = CType(arrTmp.ToArray(GetType(StockInfoHelper.Stock)), StockInfoHelper.Stock())
 
         End If
@@ -267,7 +267,7 @@ Public Class frmStockSetup
                 ' Setting lbStock.SelectedIndex above runs the change handler before tmpStock is
                 ' reordered, so the labels show the neighbouring stock. They are reloaded here
                 ' from the reordered array.
-                Dim newStock As New StockInfoHelper.Stock
+                Dim newStock As StockInfoHelper.Stock
                 newStock = tmpStock(lbStockTmp.SelectedIndex)
                 lblCode.Text = mdlCalvaZa.ShortCode(newStock.GetCode)
                 lblStock.Text = newStock.GetName()
@@ -353,7 +353,7 @@ Public Class frmStockSetup
                 ' Setting lbStock.SelectedIndex above runs the change handler before tmpStock is
                 ' reordered, so the labels show the neighbouring stock. They are reloaded here
                 ' from the reordered array.
-                Dim newStock As New StockInfoHelper.Stock
+                Dim newStock As StockInfoHelper.Stock
                 newStock = tmpStock(lbStockTmp.SelectedIndex)
                 lblCode.Text = mdlCalvaZa.ShortCode(newStock.GetCode)
                 lblStock.Text = newStock.GetName()
