@@ -19,23 +19,23 @@ Public Class frmAdd
 
     Private Sub LoadComboBox_DataTable(ByRef lsvData As ListView)
         'Create datatable
-        Dim UsStatesDataTable As DataTable = New DataTable("UsStates")
+        Dim StocksDataTable As DataTable = New DataTable("Stocks")
         'Add column of type string
-        UsStatesDataTable.Columns.Add("CODE", Type.GetType("System.String"))
+        StocksDataTable.Columns.Add("CODE", Type.GetType("System.String"))
         'Add column of type string
-        UsStatesDataTable.Columns.Add("NAME", Type.GetType("System.String"))
+        StocksDataTable.Columns.Add("NAME", Type.GetType("System.String"))
 
         Dim row As DataRow
         ' Every item needs a second sub-item for the name, or SubItems(1) throws.
         For Each lstvitem As ListViewItem In lsvData.Items
             'Add empty record in table
-            row = UsStatesDataTable.NewRow
+            row = StocksDataTable.NewRow
             'Assign the value through Column name
             row("CODE") = lstvitem.Text
             'Assign the value through Column name
             row("NAME") = lstvitem.SubItems(1).Text
             'Add row in datatable
-            UsStatesDataTable.Rows.Add(row)
+            StocksDataTable.Rows.Add(row)
         Next
         'Clear combobox
         tcbCode.SelectedIndex = -1
@@ -45,7 +45,7 @@ Public Class frmAdd
         'Assign columns value that you want to display in combobox
         tcbCode.SourceDataString = New String() {"CODE", "NAME"}
         'Assign datasource
-        tcbCode.SourceDataTable = UsStatesDataTable
+        tcbCode.SourceDataTable = StocksDataTable
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click

@@ -22,9 +22,9 @@ Public Class frmRSS
             If Not strStock Is Nothing Then
                 Dim aTmp As Array = strStock.Split("(")
                 ' Strips the market prefix and closing bracket, e.g. "sh600000)" gives "600000".
-                Dim strUrl As String = Replace(Replace(Replace(aTmp(1), "sh", ""), "sz", ""), ")", "")
+                Dim strCode As String = Replace(Replace(Replace(aTmp(1), "sh", ""), "sz", ""), ")", "")
                 Dim strName As String = aTmp(0)
-                MsgBox(strName & "--" & strUrl)
+                MsgBox(strName & "--" & strCode)
             End If
         Catch ex As Exception
 

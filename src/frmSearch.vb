@@ -23,18 +23,18 @@ Partial Public Class frmSearch
 
     Private Sub LoadComboBox_DataTable(ByRef lsvData As System.Windows.Forms.ListView)
 
-        Dim dtComboFiller As New DataTable("UsStates")
+        Dim dtComboFiller As New DataTable("Stocks")
 
         dtComboFiller.Columns.Add("CODE", Type.GetType("System.String"))
         dtComboFiller.Columns.Add("NAME", Type.GetType("System.String"))
 
         ' Each item must have a name in SubItems(1) next to the code in Text, or the loop throws
         ' before the combo box is filled.
-        For Each lsvdata1 As ListViewItem In lsvData.Items
+        For Each lsvItem As ListViewItem In lsvData.Items
             Dim rwNewRow As DataRow
             rwNewRow = dtComboFiller.NewRow()
-            rwNewRow("CODE") = lsvdata1.Text
-            rwNewRow("NAME") = lsvdata1.SubItems(1).Text
+            rwNewRow("CODE") = lsvItem.Text
+            rwNewRow("NAME") = lsvItem.SubItems(1).Text
             dtComboFiller.Rows.Add(rwNewRow)
         Next
         ' The selection and items are cleared before LoadingType is switched from ComboArrayList,
