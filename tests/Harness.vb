@@ -6,7 +6,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Runs the stand-in server as the tests' HTTP proxy, works in the program's folder, pumps the
-''' window messages while waiting, and answers the modal windows that a job opens.
+''' window messages while waiting, and answers the modal windows that an action opens.
 ''' </summary>
 Public Module Harness
     Public ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>The news feed, the update check, the log web service and the chart jobs.</summary>
+''' <summary>The news feed, the update check, the log web service and the chart fetches.</summary>
 Public Class ServiceTests
 
     Public Sub New()
@@ -38,7 +38,7 @@ Public Class ServiceTests
     End Sub
 
     <Fact>
-    Public Sub ChartJobsReportPictures()
+    Public Sub ChartFetchesReportPictures()
         strStockCode = "sh600000"
         Dim calva As New cCalvaZa
         Dim pictures As New Concurrent.ConcurrentBag(Of String)
