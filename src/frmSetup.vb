@@ -225,7 +225,7 @@ Public Class frmSetup
         ' Keeps the hidden list on the same row, which delete, edit and move depend on.
         lbStockTmp.SelectedIndex = lbStock.SelectedIndex
 
-        Dim temp, tempCode, a As String, arr As Array
+        Dim temp, tempCode, code As String, arr As Array
         Dim arrTmp() As String
         Dim tempName As String
         temp = lbStock.SelectedItem
@@ -235,9 +235,9 @@ Public Class frmSetup
                 arr = temp.Split("(")
                 ' The code part of e.g. "ABC(sh600000)" becomes "600000". A malformed entry ends
                 ' in the empty Catch, and the fields keep their old text.
-                a = Replace(Replace(Replace(arr(1), "sh", ""), "sz", ""), ")", "")
+                code = Replace(Replace(Replace(arr(1), "sh", ""), "sz", ""), ")", "")
                 tempName = arr(0)
-                txtCode.Text = a
+                txtCode.Text = code
                 txtName.Text = tempName
                 arrTmp = tempCode.Split("|")
                 txtCostPrice.Text = arrTmp(1)
@@ -329,7 +329,7 @@ Public Class frmSetup
             lbStockTmp.Items.Insert(index - 1, tmpTmp)
             lbStockTmp.SelectedIndex = index - 1
 
-            Dim temp, tempCode, a As String, arr As Array
+            Dim temp, tempCode, code As String, arr As Array
             Dim arrTmp() As String
             Dim tempName As String
             temp = lbStock.SelectedItem
@@ -337,9 +337,9 @@ Public Class frmSetup
             Try
                 If Not temp Is Nothing Then
                     arr = temp.Split("(")
-                    a = Replace(Replace(Replace(arr(1), "sh", ""), "sz", ""), ")", "")
+                    code = Replace(Replace(Replace(arr(1), "sh", ""), "sz", ""), ")", "")
                     tempName = arr(0)
-                    txtCode.Text = a
+                    txtCode.Text = code
                     txtName.Text = tempName
                     arrTmp = tempCode.Split("|")
                     txtCostPrice.Text = arrTmp(1)
@@ -377,7 +377,7 @@ Public Class frmSetup
             lbStockTmp.Items.Insert(index + 1, tmpTmp)
             lbStockTmp.SelectedIndex = index + 1
 
-            Dim temp, tempCode, a As String, arr As Array
+            Dim temp, tempCode, code As String, arr As Array
             Dim arrTmp() As String
             Dim tempName As String
             temp = lbStock.SelectedItem
@@ -385,9 +385,9 @@ Public Class frmSetup
             Try
                 If Not temp Is Nothing Then
                     arr = temp.Split("(")
-                    a = Replace(Replace(Replace(arr(1), "sh", ""), "sz", ""), ")", "")
+                    code = Replace(Replace(Replace(arr(1), "sh", ""), "sz", ""), ")", "")
                     tempName = arr(0)
-                    txtCode.Text = a
+                    txtCode.Text = code
                     txtName.Text = tempName
                     arrTmp = tempCode.Split("|")
                     txtCostPrice.Text = arrTmp(1)
