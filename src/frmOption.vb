@@ -64,7 +64,7 @@ Partial Public Class frmOption
             tbOpacity.Enabled = False
             ' Unchecking resets to 100, which is fully opaque, so OK saves it as non-transparent.
             tbOpacity.Value = 100
-            lblOpacity.Text = CStr(100)
+            lblOpacity.Text = "100"
         End If
     End Sub
 

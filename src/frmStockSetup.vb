@@ -91,19 +91,19 @@ Public Class frmStockSetup
                 ' and a rate of 25.00%.
                 Try
                     If newStock.GetScale().Equals("停盘") Then
-                        lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        lblGain.Text = CStr((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount()))
                         ' The count is compared as text. Only the exact string "0" shows a rate of 0.
                         If newStock.GetCount.Equals("0") Then
-                            lblGainLv.Text = CStr(0)
+                            lblGainLv.Text = "0"
                         Else
                             lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
                         End If
 
                     Else
-                        lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        lblGain.Text = CStr((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount()))
 
                         If newStock.GetCount.Equals("0") Then
-                            lblGainLv.Text = CStr(0)
+                            lblGainLv.Text = "0"
                         Else
                             lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
                         End If
@@ -287,18 +287,18 @@ Public Class frmStockSetup
 
                 Try
                     If newStock.GetScale().Equals("停盘") Then
-                        lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        lblGain.Text = CStr((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount()))
                         If newStock.GetCount.Equals("0") Then
-                            lblGainLv.Text = CStr(0)
+                            lblGainLv.Text = "0"
                         Else
                             lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
                         End If
 
                     Else
-                        lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        lblGain.Text = CStr((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount()))
 
                         If newStock.GetCount.Equals("0") Then
-                            lblGainLv.Text = CStr(0)
+                            lblGainLv.Text = "0"
                         Else
                             lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
                         End If
@@ -373,18 +373,18 @@ Public Class frmStockSetup
 
                 Try
                     If newStock.GetScale().Equals("停盘") Then
-                        lblGain.Text = CStr(((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        lblGain.Text = CStr((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount()))
                         If newStock.GetCount.Equals("0") Then
-                            lblGainLv.Text = CStr(0)
+                            lblGainLv.Text = "0"
                         Else
                             lblGainLv.Text = ((Double.Parse(newStock.GetYestoday()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
                         End If
 
                     Else
-                        lblGain.Text = CStr(((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount())))
+                        lblGain.Text = CStr((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) * Double.Parse(newStock.GetCount()))
 
                         If newStock.GetCount.Equals("0") Then
-                            lblGainLv.Text = CStr(0)
+                            lblGainLv.Text = "0"
                         Else
                             lblGainLv.Text = ((Double.Parse(newStock.GetPrice()) - Double.Parse(newStock.GetCostPrice())) / Double.Parse(newStock.GetCostPrice())).ToString("0.00%")
                         End If
