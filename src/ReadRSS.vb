@@ -12,10 +12,7 @@ Public Class ReadRSS
         Dim doc As New XmlDocument
         s = ""
         doc.Load(rssurl)
-        '命名空间处理
         Dim Itemlist As XmlNodeList = doc.SelectNodes("/rss/channel/item")
-        Dim Xm As New XmlNamespaceManager(doc.NameTable)
-        Xm.AddNamespace("dc", "http://purl.org/dc/elements/1.1/")
         Dim i As Integer = 1
         For num As Integer = 0 To Itemlist.Count - 1
             '记录在Arraylist
